@@ -1,0 +1,104 @@
+Public NotInheritable Class Commun
+   Private Shared m_randomNumberGenerator As System.Security.Cryptography.RNGCryptoServiceProvider
+
+   Public Shared Function CreateArray(Of T)(ByVal length As Integer) As T()
+      Return DirectCast(Array.CreateInstance(GetType(T), length), T())
+   End Function
+
+   Public Shared ReadOnly Property RandomInt32Between(ByVal startNumber As Integer, ByVal stopNumber As Integer) As Integer
+      Get
+         Dim random As UInteger
+         Dim randomBytes As Byte() = CreateArray(Of Byte)(4)
+         If (m_randomNumberGenerator Is Nothing) Then
+            m_randomNumberGenerator = New System.Security.Cryptography.RNGCryptoServiceProvider
+         End If
+
+         m_randomNumberGenerator.GetBytes(randomBytes)
+         random = System.BitConverter.ToUInt32(randomBytes, 0)
+         ' The / operator divides as Double, so the fraction runs from 0 to 1 inclusive and both
+         ' bounds can come out. Convert.ToInt32 rounds halves to even: with 0 and 9, a fraction of
+         ' 0.5 gives 4.5, which becomes 4.
+         RandomInt32Between = Convert.ToInt32((random / System.UInt32.MaxValue) * (stopNumber - startNumber) + startNumber)
+      End Get
+   End Property
+
+
+   Public Shared Sub RandomizeList(ByVal source As List(Of Integer()))
+      Dim I As Integer, swapPos As Integer, temp As Integer()
+      For I = 0 To (source.Count - 1)
+         ' The upper bound is inclusive here, so Count - 1 keeps swapPos a valid index.
+         swapPos = RandomInt32Between(0, source.Count - 1)
+         If I <> swapPos Then
+            temp = CType(source(I), Integer())
+            source(I) = source(swapPos)
+            source(swapPos) = temp
+         End If
+      Next
+   End Sub
+
+
+	Public Shared Function ConvertMilliSecondeToString(ByVal TempsEnMilliSeconde As Double) As String
+		Try
+			Dim TempsEnSeconde As TimeSpan
+			TempsEnSeconde = New TimeSpan
+			TempsEnSeconde = TimeSpan.FromMilliseconds(TempsEnMilliSeconde)
+
+			' Each component is truncated and sub-second parts are dropped: 90500 ms gives "1min
+			' 30s".
+			If TempsEnSeconde.Days > 0 Then
+				Return String.Format("{0}j {1}h {2}min {3}s", TempsEnSeconde.Days, TempsEnSeconde.Hours, TempsEnSeconde.Minutes, TempsEnSeconde.Seconds)
+			ElseIf TempsEnSeconde.Hours > 0 Then
+				Return String.Format("{0}h {1}min {2}s", TempsEnSeconde.Hours, TempsEnSeconde.Minutes, TempsEnSeconde.Seconds)
+			ElseIf TempsEnSeconde.Minutes > 0 Then
+				Return String.Format("{0}min {1}s", TempsEnSeconde.Minutes, TempsEnSeconde.Seconds)
+			ElseIf TempsEnSeconde.Seconds > 0 Then
+				Return String.Format("{0}s", TempsEnSeconde.Seconds)
+			Else
+				Return String.Format("{0}ms", "")
+			End If
+		Catch ex As Exception
+			' Overflow or NaN from FromMilliseconds reaches the caller wrapped here.
+			Throw New Exception("Erreur la conversion jj:hh:mm:ss", ex)
+		End Try
+	End Function
+End Class
+
+Public Class Melangeur
+Implements IComparer
+
+   Private Shared ReadOnly rnd As Random = New Random
+
+   Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements System.Collections.IComparer.Compare
+		If Object.Equals(x, y) Then
+			Return (0)
+		Else
+			Return (rnd.Next(-1, 1))
+		End If
+   End Function
+
+   Public Shared Sub RandomList(ByVal source As List(Of Object()))
+		Dim I As Integer, swapPos As Integer, temp As Object()
+		For I = 0 To (source.Count - 1)
+			swapPos = rnd.Next(0, source.Count - 1)
+			If I <> swapPos Then
+				temp = source(I)
+				source(I) = source(swapPos)
+				source(swapPos) = temp
+			End If
+		Next
+   End Sub
+
+   Public Sub FisherYates(ByVal ary As Integer())
+      Dim j As Integer = ary.Length - 1
+      Dim i As Integer
+      For i = j To 0 Step -1
+         ' Random.Next excludes its upper bound, so i + 1 lets ia equal i and an element may stay
+         ' in place. An empty array skips the loop.
+         Dim ia As Integer = rnd.Next(0, i + 1)
+         Dim ib As Integer = ary(i)
+         ary(i) = ary(ia)
+         ary(ia) = ib
+      Next
+   End Sub
+
+End Class
