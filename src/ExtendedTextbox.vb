@@ -1,0 +1,44 @@
+''' <summary>
+''' TextBox qui peut n'accepter que des chiffres, sélectionner son texte quand il reçoit le focus
+''' et retirer les espaces aux deux bouts quand il le perd.
+''' </summary>
+Public Class ExtendedTextbox
+    Inherits System.Windows.Forms.TextBox
+
+    Public Enum KeystrokeOption
+        Normal = 0
+        NumbersOnly = 1
+    End Enum
+
+    Public Property KeyStrokes As KeystrokeOption = KeystrokeOption.Normal
+    ' Avec NumbersOnly, laissent aussi passer le séparateur décimal, le signe moins ou le
+    ' séparateur des milliers de la culture courante.
+    Public Property DecimalPoint As Boolean
+    Public Property MinusSign As Boolean
+    Public Property ThousandsSeparator As Boolean
+    Public Property HighlightText As Boolean
+    Public Property TrimSpaces As Boolean
+
+    Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
+        ' Les touches de contrôle (retour arrière, copier, coller...) passent toujours.
+        If KeyStrokes = KeystrokeOption.NumbersOnly AndAlso
+           Not (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) AndAlso Not Char.IsControl(e.KeyChar) Then
+            Dim format As System.Globalization.NumberFormatInfo = System.Globalization.NumberFormatInfo.CurrentInfo
+            Dim key As String = e.KeyChar.ToString
+            e.Handled = Not ((DecimalPoint AndAlso key = format.NumberDecimalSeparator) OrElse
+                             (MinusSign AndAlso key = format.NegativeSign) OrElse
+                             (ThousandsSeparator AndAlso key = format.NumberGroupSeparator))
+        End If
+        MyBase.OnKeyPress(e)
+    End Sub
+
+    Protected Overrides Sub OnGotFocus(e As EventArgs)
+        MyBase.OnGotFocus(e)
+        If HighlightText Then SelectAll()
+    End Sub
+
+    Protected Overrides Sub OnLeave(e As EventArgs)
+        If TrimSpaces Then Text = Text.Trim()
+        MyBase.OnLeave(e)
+    End Sub
+End Class
