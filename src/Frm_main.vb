@@ -339,9 +339,8 @@ Public Class Frm_main
         If SplitStrToList(My.Settings.Tables).Count > 0 Then
             Me.Text = My.Settings.Tables
             m_TablesRetenues = SplitStrToList(My.Settings.Tables)
-            ' NupDwnAmplitude still holds its designer value here; the saved amplitude is applied
-            ' further down.
-            lblItemsLimited.Text = " sur les " & (m_TablesRetenues.Count * (NupDwnAmplitude.Value + 1)).ToString & " possibles."
+            ' NupDwnAmplitude still holds its designer value here, so the saved amplitude is used.
+            lblItemsLimited.Text = " sur les " & (m_TablesRetenues.Count * (My.Settings.Amplitude + 1)).ToString & " possibles."
             If m_TablesRetenues.Count >= 3 Then
                 grpbxItemsLimited.Enabled = True
             Else
@@ -956,7 +955,7 @@ Public Class Frm_main
         If m_countDownIndex <= 0 Then
             If String.IsNullOrEmpty(TxtBxAnswer.Text) Then
                 ' BtnAnswer_Click refuses an empty box; a numeric placeholder makes it accept the
-                ' timed-out question.
+                ' timed-out question, and it scores the placeholder as an error.
                 TxtBxAnswer.Text = "00000"
             End If
             Try
@@ -1032,7 +1031,7 @@ Public Class Frm_main
             End Try
 
             ' m_LaSoluce holds the solution as text and is converted back for the comparison.
-            If Integer.Parse(TxtBxAnswer.Text, System.Globalization.NumberStyles.AllowThousands) = CInt(m_LaSoluce) Then
+            If TxtBxAnswer.Text <> "00000" AndAlso Integer.Parse(TxtBxAnswer.Text, System.Globalization.NumberStyles.AllowThousands) = CInt(m_LaSoluce) Then
                 m_totalCorrect += 1
                 LblCorrect.ForeColor = Color.Green
                 LblCorrect.Text = "C'est exact."

@@ -54,7 +54,7 @@ Public NotInheritable Class Commun
 			ElseIf TempsEnSeconde.Seconds > 0 Then
 				Return String.Format("{0}s", TempsEnSeconde.Seconds)
 			Else
-				Return String.Format("{0}ms", "")
+				Return String.Format("{0}ms", TempsEnSeconde.Milliseconds)
 			End If
 		Catch ex As Exception
 			' Overflow or NaN from FromMilliseconds reaches the caller wrapped here.
