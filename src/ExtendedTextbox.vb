@@ -1,6 +1,6 @@
 ''' <summary>
 ''' TextBox qui peut n'accepter que des chiffres, sélectionner son texte quand il reçoit le focus
-''' et retirer les espaces aux deux bouts quand il le perd.
+''' (au clavier ou d'un clic) et retirer les espaces aux deux bouts quand il le perd.
 ''' </summary>
 Public Class ExtendedTextbox
     Inherits System.Windows.Forms.TextBox
@@ -32,9 +32,29 @@ Public Class ExtendedTextbox
         MyBase.OnKeyPress(e)
     End Sub
 
+    ' focusing : vrai jusqu'à la fin du message qui a donné le focus, où appuie le clic qui l'a donné.
+    ' focusClick : vrai de l'appui de ce clic à son relâchement.
+    Private focusing As Boolean
+    Private focusClick As Boolean
+
     Protected Overrides Sub OnGotFocus(e As EventArgs)
         MyBase.OnGotFocus(e)
         If HighlightText Then SelectAll()
+        focusing = True
+        BeginInvoke(New MethodInvoker(Sub() focusing = False))
+    End Sub
+
+    Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+        focusClick = focusing
+        MyBase.OnMouseDown(e)
+    End Sub
+
+    ' Le clic qui donne le focus place ensuite le curseur : son relâchement sélectionne tout, sauf
+    ' s'il a tiré une sélection.
+    Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
+        MyBase.OnMouseUp(e)
+        If HighlightText AndAlso focusClick AndAlso SelectionLength = 0 Then SelectAll()
+        focusClick = False
     End Sub
 
     Protected Overrides Sub OnLeave(e As EventArgs)

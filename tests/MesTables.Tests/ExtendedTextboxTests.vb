@@ -35,8 +35,23 @@ Public Class ExtendedTextboxTests
             Raise(form.TxtBxAnswer, "OnLeave", EventArgs.Empty)
             Assert.Equal(" 3", form.TxtBxAnswer.Text)
 
-            Raise(form.exttxbxNbreItemsLimited, "OnGotFocus", EventArgs.Empty)
-            Assert.Equal(2, form.exttxbxNbreItemsLimited.SelectionLength)
+            Dim box As ExtendedTextbox = form.exttxbxNbreItemsLimited
+            Raise(box, "OnGotFocus", EventArgs.Empty)
+            Assert.Equal(2, box.SelectionLength)
+            ' The click that gave the focus placed the caret after the text: its mouse-up selects all.
+            Dim click As New MouseEventArgs(MouseButtons.Left, 1, box.Width - 3, 3, 0)
+            Raise(box, "OnMouseDown", click) : Raise(box, "OnMouseUp", click)
+            Assert.Equal(2, box.SelectionLength)
+            ' A later click, or one after a focus given by the keyboard, places the caret; the pauses
+            ' keep two clicks from making a double click.
+            Dim pause As Double = SystemInformation.DoubleClickTime / 1000 + 0.1
+            Pump(pause)
+            Raise(box, "OnMouseDown", click) : Raise(box, "OnMouseUp", click)
+            Assert.Equal(0, box.SelectionLength)
+            Raise(box, "OnGotFocus", EventArgs.Empty)
+            Pump(pause)
+            Raise(box, "OnMouseDown", click) : Raise(box, "OnMouseUp", click)
+            Assert.Equal(0, box.SelectionLength)
         End Using
     End Sub
 End Class
