@@ -173,6 +173,7 @@ Public Class Frm_main
     Handles NupDwnAmplitude.ValueChanged
         My.Settings.Amplitude = NupDwnAmplitude.Value
         m_Amplitude = NupDwnAmplitude.Value
+        lblItemsLimited.Text = " sur les " & (m_TablesRetenues.Count * (NupDwnAmplitude.Value + 1)).ToString & " possibles."
     End Sub
     '++++++++++++++++++++++++++++++++++++++
     Private Sub RadBtnSon_CheckedChanged(sender As Object, e As EventArgs) _
@@ -258,22 +259,22 @@ Public Class Frm_main
             exttxbxNbreItemsLimited.Text = (m_TablesRetenues.Count * (NupDwnAmplitude.Value + 1)).ToString
             exttxbxNbreItemsLimited.Focus()
         Else
-            If CInt(exttxbxNbreItemsLimited.Text) < 10 Then
-                MsgBox("Tu ne dois pas demander moins de 10 questions !" & vbCrLf &
-                       "J'ai mis 10 à ta place, mais tu peux changer.")
-
-                exttxbxNbreItemsLimited.Text = "10"
-                exttxbxNbreItemsLimited.Focus()
-            End If
-
-            If CInt(exttxbxNbreItemsLimited.Text) > m_TablesRetenues.Count * (NupDwnAmplitude.Value + 1) Then
-                MsgBox("Tu ne dois pas demander plus de questions qu'il est possible !" & vbCrLf &
-               "J'ai mis le nombre maximal à ta place, mais tu peux changer.")
-
-                exttxbxNbreItemsLimited.Text = (m_TablesRetenues.Count * (NupDwnAmplitude.Value + 1)).ToString
-                exttxbxNbreItemsLimited.Focus()
-            End If
             Try
+                If CInt(exttxbxNbreItemsLimited.Text) < 10 Then
+                    MsgBox("Tu ne dois pas demander moins de 10 questions !" & vbCrLf &
+                           "J'ai mis 10 à ta place, mais tu peux changer.")
+
+                    exttxbxNbreItemsLimited.Text = "10"
+                    exttxbxNbreItemsLimited.Focus()
+                End If
+
+                If CInt(exttxbxNbreItemsLimited.Text) > m_TablesRetenues.Count * (NupDwnAmplitude.Value + 1) Then
+                    MsgBox("Tu ne dois pas demander plus de questions qu'il est possible !" & vbCrLf &
+                   "J'ai mis le nombre maximal à ta place, mais tu peux changer.")
+
+                    exttxbxNbreItemsLimited.Text = (m_TablesRetenues.Count * (NupDwnAmplitude.Value + 1)).ToString
+                    exttxbxNbreItemsLimited.Focus()
+                End If
                 ' The text is converted implicitly to Integer; a conversion failure lands in the
                 ' Catch, which restores the maximum.
                 m_NbQuest = exttxbxNbreItemsLimited.Text
@@ -1022,12 +1023,13 @@ Public Class Frm_main
 
             Try
                 ' Parsed once to validate before comparing. AllowThousands accepts digits grouped
-                ' with the current culture's thousands separator.
+                ' with the current culture's thousands separator. An answer it refuses, such as a
+                ' negative or decimal number, gets the placeholder and is scored as an error.
                 Integer.Parse(TxtBxAnswer.Text, System.Globalization.NumberStyles.AllowThousands)
             Catch ex As Exception
                 MsgBox("Problème avec la conversion du textBox." & vbCrLf &
                        ex.Message)
-                Exit Sub
+                TxtBxAnswer.Text = "00000"
             End Try
 
             ' m_LaSoluce holds the solution as text and is converted back for the comparison.

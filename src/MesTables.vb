@@ -15,10 +15,9 @@ Public NotInheritable Class Commun
 
          m_randomNumberGenerator.GetBytes(randomBytes)
          random = System.BitConverter.ToUInt32(randomBytes, 0)
-         ' The / operator divides as Double, so the fraction runs from 0 to 1 inclusive and both
-         ' bounds can come out. Convert.ToInt32 rounds halves to even: with 0 and 9, a fraction of
-         ' 0.5 gives 4.5, which becomes 4.
-         RandomInt32Between = Convert.ToInt32((random / System.UInt32.MaxValue) * (stopNumber - startNumber) + startNumber)
+         ' The / operator divides as Double; dividing by MaxValue + 1 keeps the fraction below 1,
+         ' so Math.Floor gives each number from startNumber to stopNumber inclusive an equal share.
+         RandomInt32Between = Convert.ToInt32(Math.Floor((random / (System.UInt32.MaxValue + 1.0)) * (stopNumber - startNumber + 1)) + startNumber)
       End Get
    End Property
 
@@ -72,14 +71,14 @@ Implements IComparer
 		If Object.Equals(x, y) Then
 			Return (0)
 		Else
-			Return (rnd.Next(-1, 1))
+			Return (rnd.Next(-1, 2))
 		End If
    End Function
 
    Public Shared Sub RandomList(ByVal source As List(Of Object()))
 		Dim I As Integer, swapPos As Integer, temp As Object()
 		For I = 0 To (source.Count - 1)
-			swapPos = rnd.Next(0, source.Count - 1)
+			swapPos = rnd.Next(0, source.Count)
 			If I <> swapPos Then
 				temp = source(I)
 				source(I) = source(swapPos)

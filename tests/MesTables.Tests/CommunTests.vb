@@ -12,12 +12,12 @@ Public Class CommunTests
     End Sub
 
     <Fact>
-    Public Sub RandomInt32Between_StaysWithinItsBounds_AndReachesBoth()
-        Dim drawn As New HashSet(Of Integer)
-        For i As Integer = 1 To 2000
-            drawn.Add(Commun.RandomInt32Between(2, 5))
-        Next
-        Assert.Equal({2, 3, 4, 5}, drawn.OrderBy(Function(n) n).ToArray())
+    Public Sub RandomInt32Between_DrawsEachNumberOfItsBoundsEvenly()
+        Dim drawn = Enumerable.Range(1, 2000).Select(Function(i) Commun.RandomInt32Between(2, 5)).
+            GroupBy(Function(n) n).OrderBy(Function(g) g.Key).ToArray()
+        Assert.Equal({2, 3, 4, 5}, drawn.Select(Function(g) g.Key))
+        ' About 500 each: the bounds come out as often as the numbers between them.
+        Assert.All(drawn, Sub(g) Assert.InRange(g.Count(), 400, 600))
     End Sub
 
     <Fact>
@@ -35,5 +35,20 @@ Public Class CommunTests
         Dim numbers As Integer() = Enumerable.Range(0, 20).ToArray()
         Call New Melangeur().FisherYates(numbers)
         Assert.Equal(Enumerable.Range(0, 20), numbers.OrderBy(Function(n) n))
+    End Sub
+
+    <Fact>
+    Public Sub Melangeur_CompareAndRandomList_GiveEveryOutcome()
+        Dim comparer As New Melangeur()
+        Dim answers As New HashSet(Of Integer)
+        Dim orders As New HashSet(Of String)
+        For i As Integer = 1 To 200
+            answers.Add(comparer.Compare(1, 2))
+            Dim pair As New List(Of Object()) From {({"a"}), ({"b"})}
+            Melangeur.RandomList(pair)
+            orders.Add(pair(0)(0) & pair(1)(0))
+        Next
+        Assert.Equal({-1, 0, 1}, answers.OrderBy(Function(n) n))
+        Assert.Equal({"ab", "ba"}, orders.OrderBy(Function(o) o))
     End Sub
 End Class

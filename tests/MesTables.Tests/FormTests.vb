@@ -197,6 +197,11 @@ Public Class FormTests
             Assert.Equal(12, form.TestProgress.Maximum)
             WaitNextQuestion(form)
             Assert.Equal("Question n°2 sur 12", form.TSSLblState.Text)
+            ' A negative answer fails the parse: a message, then an error like any other.
+            Assert.Single(CloseDialogs(Sub() Answer(form, "-3")))
+            Assert.Equal("C'est faux !", form.LblCorrect.Text)
+            Assert.Equal(13, form.TestProgress.Maximum)
+            WaitNextQuestion(form)
             form.BtnGo.PerformClick()
         End Using
     End Sub
@@ -210,8 +215,9 @@ Public Class FormTests
             Dim box As ExtendedTextbox = form.exttxbxNbreItemsLimited
             Assert.Equal(" sur les 33 possibles.", form.lblItemsLimited.Text)
             form.chkbxItemsLimited.Checked = True
-            ' Empty: the maximum, 3 tables × 11; under 10: 10; over the maximum: the maximum.
-            For Each typed As String() In {({"", "33"}), ({"5", "10"}), ({"50", "33"})}
+            ' Empty: the maximum, 3 tables × 11; under 10: 10; over the maximum or not a number:
+            ' the maximum.
+            For Each typed As String() In {({"", "33"}), ({"5", "10"}), ({"50", "33"}), ({"abc", "33"})}
                 box.Text = typed(0)
                 Assert.Single(CloseDialogs(Sub() Raise(box, "OnValidated", EventArgs.Empty)))
                 Assert.Equal(typed(1), box.Text)
