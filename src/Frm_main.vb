@@ -340,8 +340,9 @@ Public Class Frm_main
         If SplitStrToList(My.Settings.Tables).Count > 0 Then
             Me.Text = My.Settings.Tables
             m_TablesRetenues = SplitStrToList(My.Settings.Tables)
-            ' NupDwnAmplitude still holds its designer value here, so the saved amplitude is used.
-            lblItemsLimited.Text = " sur les " & (m_TablesRetenues.Count * (My.Settings.Amplitude + 1)).ToString & " possibles."
+            ' NupDwnAmplitude still holds its designer value here; the saved amplitude is applied
+            ' further down.
+            lblItemsLimited.Text = " sur les " & (m_TablesRetenues.Count * (NupDwnAmplitude.Value + 1)).ToString & " possibles."
             If m_TablesRetenues.Count >= 3 Then
                 grpbxItemsLimited.Enabled = True
             Else
