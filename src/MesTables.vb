@@ -2,7 +2,7 @@ Public NotInheritable Class Commun
    Private Shared m_randomNumberGenerator As System.Security.Cryptography.RNGCryptoServiceProvider
 
    Public Shared Function CreateArray(Of T)(ByVal length As Integer) As T()
-      Return DirectCast(Array.CreateInstance(GetType(T), length), T())
+      Return New T(length - 1) {}
    End Function
 
    Public Shared ReadOnly Property RandomInt32Between(ByVal startNumber As Integer, ByVal stopNumber As Integer) As Integer
@@ -28,7 +28,7 @@ Public NotInheritable Class Commun
          ' The upper bound is inclusive here, so Count - 1 keeps swapPos a valid index.
          swapPos = RandomInt32Between(0, source.Count - 1)
          If I <> swapPos Then
-            temp = CType(source(I), Integer())
+            temp = source(I)
             source(I) = source(swapPos)
             source(swapPos) = temp
          End If
@@ -38,22 +38,20 @@ Public NotInheritable Class Commun
 
 	Public Shared Function ConvertMilliSecondeToString(ByVal TempsEnMilliSeconde As Double) As String
 		Try
-			Dim TempsEnSeconde As TimeSpan
-			TempsEnSeconde = New TimeSpan
-			TempsEnSeconde = TimeSpan.FromMilliseconds(TempsEnMilliSeconde)
+			Dim Temps As TimeSpan = TimeSpan.FromMilliseconds(TempsEnMilliSeconde)
 
 			' Each component is truncated and sub-second parts are dropped: 90500 ms gives "1min
 			' 30s".
-			If TempsEnSeconde.Days > 0 Then
-				Return String.Format("{0}j {1}h {2}min {3}s", TempsEnSeconde.Days, TempsEnSeconde.Hours, TempsEnSeconde.Minutes, TempsEnSeconde.Seconds)
-			ElseIf TempsEnSeconde.Hours > 0 Then
-				Return String.Format("{0}h {1}min {2}s", TempsEnSeconde.Hours, TempsEnSeconde.Minutes, TempsEnSeconde.Seconds)
-			ElseIf TempsEnSeconde.Minutes > 0 Then
-				Return String.Format("{0}min {1}s", TempsEnSeconde.Minutes, TempsEnSeconde.Seconds)
-			ElseIf TempsEnSeconde.Seconds > 0 Then
-				Return String.Format("{0}s", TempsEnSeconde.Seconds)
+			If Temps.Days > 0 Then
+				Return String.Format("{0}j {1}h {2}min {3}s", Temps.Days, Temps.Hours, Temps.Minutes, Temps.Seconds)
+			ElseIf Temps.Hours > 0 Then
+				Return String.Format("{0}h {1}min {2}s", Temps.Hours, Temps.Minutes, Temps.Seconds)
+			ElseIf Temps.Minutes > 0 Then
+				Return String.Format("{0}min {1}s", Temps.Minutes, Temps.Seconds)
+			ElseIf Temps.Seconds > 0 Then
+				Return String.Format("{0}s", Temps.Seconds)
 			Else
-				Return String.Format("{0}ms", TempsEnSeconde.Milliseconds)
+				Return String.Format("{0}ms", Temps.Milliseconds)
 			End If
 		Catch ex As Exception
 			' Overflow or NaN from FromMilliseconds reaches the caller wrapped here.
@@ -69,9 +67,9 @@ Implements IComparer
 
    Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements System.Collections.IComparer.Compare
 		If Object.Equals(x, y) Then
-			Return (0)
+			Return 0
 		Else
-			Return (rnd.Next(-1, 2))
+			Return rnd.Next(-1, 2)
 		End If
    End Function
 
@@ -88,15 +86,13 @@ Implements IComparer
    End Sub
 
    Public Sub FisherYates(ByVal ary As Integer())
-      Dim j As Integer = ary.Length - 1
-      Dim i As Integer
-      For i = j To 0 Step -1
-         ' Random.Next excludes its upper bound, so i + 1 lets ia equal i and an element may stay
-         ' in place. An empty array skips the loop.
-         Dim ia As Integer = rnd.Next(0, i + 1)
-         Dim ib As Integer = ary(i)
-         ary(i) = ary(ia)
-         ary(ia) = ib
+      For i As Integer = ary.Length - 1 To 0 Step -1
+         ' Random.Next excludes its upper bound, so i + 1 lets swapPos equal i and an element may
+         ' stay in place. An empty array skips the loop.
+         Dim swapPos As Integer = rnd.Next(0, i + 1)
+         Dim temp As Integer = ary(i)
+         ary(i) = ary(swapPos)
+         ary(swapPos) = temp
       Next
    End Sub
 
