@@ -292,7 +292,7 @@ Public Class Frm_main
 
 #Region "Form"
 
-    Private Sub Frm_reglages_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) _
+    Private Sub Frm_main_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) _
     Handles Me.FormClosing
         ' Handlers write My.Settings on every change; this persists them on close.
         My.Settings.Save()
@@ -458,8 +458,7 @@ Public Class Frm_main
                                ByVal FeedBackCountDown As Integer) As String
         ' Milliseconds for the whole set. 33 items at 5 s per question plus 3 s of feedback give
         ' 33 × 8000 = 264000.
-        Dim estime As String = Commun.ConvertMilliSecondeToString(NbrItems * (QuestCountDown + FeedBackCountDown))
-        Return estime
+        Return Commun.ConvertMilliSecondeToString(NbrItems * (QuestCountDown + FeedBackCountDown))
     End Function
 
 
@@ -503,9 +502,7 @@ Public Class Frm_main
         Dim delimItems() As Char = {",", ".", " "}
         ' String.Trim with characters strips them only at both ends, so inner separators stay: "1,
         ' 2, " becomes "1, 2".
-        str = str.Trim((delimItems))
-
-        Return str
+        Return str.Trim(delimItems)
     End Function
     '
     Private Function SplitStrToList(ByVal str As String) As List(Of Integer)
@@ -681,30 +678,27 @@ Public Class Frm_main
     ' Pile ou face ?
     ' Détermine la position des facteurs et l'oppération à effectuer.
     Public Function PileOuFace() As Integer
-        Dim retNum As Integer
-        ' Initialize the random-number generator.       
+        ' Initialize the random-number generator.
         Randomize()
-        ' Generate random value 0 or 1.        
-        retNum = CInt(Int((2 * Rnd())))
-        Return retNum
+        ' Generate random value 0 or 1.
+        Return CInt(Int(2 * Rnd()))
     End Function
 
 
     ' ###################################################
     ' Ouvre avec le logiciel associé à l'extension de la cible
-    Private Sub Show_Document(FILENAME As String)
-        Dim PROCESS1 As System.Diagnostics.Process = Nothing
+    Private Sub Show_Document(fileName As String)
+        Dim documentProcess As System.Diagnostics.Process = Nothing
         Try
-            ' FILENAME is relative, so it is looked up in the current working directory; a missing
+            ' fileName is relative, so it is looked up in the current working directory; a missing
             ' file does nothing.
-            If My.Computer.FileSystem.FileExists(FILENAME) Then
-                'Ouverture des fichiers avec l'application par défaut associée 
-                PROCESS1 = System.Diagnostics.Process.Start(FILENAME)
-                PROCESS1.Dispose()
+            If My.Computer.FileSystem.FileExists(fileName) Then
+                'Ouverture des fichiers avec l'application par défaut associée
+                documentProcess = System.Diagnostics.Process.Start(fileName)
+                documentProcess.Dispose()
             End If
         Catch ex As Exception
 
-        Finally
         End Try
     End Sub
 #End Region
@@ -932,9 +926,8 @@ Public Class Frm_main
     Private Sub NextExpressionDelay_Elapsed(sender As Object, e As System.Timers.ElapsedEventArgs) Handles NextExpressionDelay.Elapsed
         Try
             ' System.Timers.Timer raises Elapsed on a thread-pool thread, and Invoke runs
-            ' ShowNextExpression on the UI thread that owns the controls. CrossAppDomainDelegate
-            ' serves only as a parameterless delegate type.
-            Me.Invoke(New CrossAppDomainDelegate(AddressOf ShowNextExpression))
+            ' ShowNextExpression on the UI thread that owns the controls.
+            Me.Invoke(New MethodInvoker(AddressOf ShowNextExpression))
         Catch ex As Exception
             MsgBox("Problème avec m_nextExpressionDelay.Elapsed" & vbCrLf & ex.Message)
         End Try
@@ -943,7 +936,7 @@ Public Class Frm_main
     Private Sub CountDownTimer_Elapsed(sender As Object, e As System.Timers.ElapsedEventArgs) Handles CountDownTimer.Elapsed
         Try
             ' Same marshalling to the UI thread, once per tick.
-            Me.Invoke(New CrossAppDomainDelegate(AddressOf DecrementCountDown))
+            Me.Invoke(New MethodInvoker(AddressOf DecrementCountDown))
         Catch ex As Exception
             MsgBox("Problème avec m_countDownTimer.Elapsed" & vbCrLf & ex.Message)
         End Try
